@@ -8,7 +8,7 @@ Imports System.Xml
 Public Class AutoUpdate
     Private Tempfolder As String = Application.StartupPath & "\temp"
 
-    Dim address As String = "http://update.novelreader.example/"
+    Public address As String = "http://update.novelreader.example/"
     Dim UPdateDataSet As New DataSet
     Dim MyWebClient As New WebClient
     Dim Alldownloadbyte As Integer
