@@ -303,8 +303,8 @@ Partial Class txtform
         '
         'ReadstyleBindingSource
         '
-        Me.ReadstyleBindingSource.DataMember = "readstyle"
         Me.ReadstyleBindingSource.DataSource = Me.IecloneDataSetBindingSource
+        Me.ReadstyleBindingSource.DataMember = "readstyle"
         '
         'ReadstyleBindingSource1
         '
