@@ -5,11 +5,7 @@
 Module AppManager
 
     'ieclone.mdb 在程序目录下
-    Public ReadOnly Property ConnString() As String
-        Get
-            Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\ieclone.mdb"
-        End Get
-    End Property
+    Public ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\ieclone.mdb"
 
     '无参数: 阅读器; /update [地址]: 在线更新; 其他: 下载该地址的文件
     Sub Main(ByVal args() As String)

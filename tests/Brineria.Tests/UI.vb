@@ -64,6 +64,27 @@ Friend Module UI
         Return texts
     End Function
 
+    ''' <summary>
+    ''' Answers the next common dialog (file or colour) by pressing its button named button, after
+    ''' typing fileName into a file dialog's name box.
+    ''' </summary>
+    Sub Answer(ByVal button As String, Optional ByVal fileName As String = Nothing)
+        WhenShown(Sub(d As Form)
+                      Dim controls As IEnumerable(Of Control) = Descendants(d)
+                      If fileName IsNot Nothing Then controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                      controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                  End Sub)
+    End Sub
+
+    Private Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
+    ''' <summary>Clicks a control with the mouse, as a user would.</summary>
+    Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
     ''' <summary>Lets the message loop run for a while.</summary>
     Sub Pump(ByVal milliseconds As Integer)
         Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
