@@ -83,7 +83,7 @@ Public Class AutoUpdate
 
         If Me.UPdateDataSet.Tables("file").Rows.Count = 0 Then
             MsgBox("您目前的版本已经是最新版,不需要升级。")
-            Me.Hide()
+            Me.Invoke(New MethodInvoker(AddressOf Me.Hide))
         Else
             Label2.Text = "当前版本：" & Getcurversion(Application.StartupPath & "\" & Me.UPdateDataSet.Tables("file").Rows(0).Item("target"))
             Label3.Text = "服务器版本：" & Me.UPdateDataSet.Tables("file").Rows(0).Item("version")
@@ -137,7 +137,7 @@ Public Class AutoUpdate
                 ProgressCdownload.Minimum = 0
 
                 CntRead = 0
-                ReDim buffer(UPdateDataSet.Tables("file").Rows(i).Item("filelength"))
+                ReDim buffer(UPdateDataSet.Tables("file").Rows(i).Item("filelength") - 1)
                 stmRequest = CType(WebRequest.Create(UPdateDataSet.Tables("file").Rows(i).Item("downurl")), HttpWebRequest)
                 stmResponse = CType(stmRequest.GetResponse, HttpWebResponse)
                 DataStream = D.OpenRead(UPdateDataSet.Tables("file").Rows(i).Item("downurl"))
@@ -254,7 +254,7 @@ Public Class AutoUpdate
     End Function
 
     Private Function PathInsideFolder(ByVal baseDir As String, ByVal relativePath As String) As String
-        Dim basePath As String = Path.GetFullPath(baseDir).TrimEnd("\"c) & "\"
+        Dim basePath As String = Path.GetFullPath(baseDir.TrimEnd("\"c) & "\")
         Dim fullPath As String = Path.GetFullPath(basePath & relativePath)
         If Not fullPath.StartsWith(basePath, StringComparison.OrdinalIgnoreCase) Then
             Throw New IOException("Path is outside the target directory: " & relativePath)
@@ -307,7 +307,7 @@ Public Class AutoUpdate
 
     Private Sub Startexe()
         Try
-            System.Diagnostics.Process.Start(Application.StartupPath + "\" & "Brineria.exe")
+            System.Diagnostics.Process.Start(Path.Combine(Application.StartupPath, "Brineria.exe"))
             End
             Application.Exit()
         Catch ex As Exception
