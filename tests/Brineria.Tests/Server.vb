@@ -50,7 +50,7 @@ Friend Class Server
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        listener.Close()
+        If listener.IsListening Then listener.Close()
     End Sub
 
 End Class

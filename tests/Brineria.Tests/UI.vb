@@ -36,7 +36,7 @@ Friend Module UI
 
     ''' <summary>
     ''' Runs action and closes each modal window it opens, returning their texts: a MsgBox's
-    ''' message, frmError's exception message, else the window's caption.
+    ''' message, frmError's exception message after "frmError: ", else the window's caption.
     ''' </summary>
     Function Dialogs(ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)
@@ -48,7 +48,7 @@ Friend Module UI
                                        If message IsNot Nothing Then
                                            texts.Add(CStr(message.GetValue(f)))
                                        ElseIf TypeOf f Is Brineria.frmError Then
-                                           texts.Add(DirectCast(f, Brineria.frmError).err.Message)
+                                           texts.Add("frmError: " & DirectCast(f, Brineria.frmError).err.Message)
                                        Else
                                            texts.Add(f.Text)
                                        End If
