@@ -27,25 +27,36 @@ Friend Class Server
         probe.Stop()
     End Function
 
+    ''' <summary>
+    ''' Answers each request on a thread of its own, as a web server does: the program asks for a
+    ''' file a second time while it still holds the first response unread.
+    ''' </summary>
     Private Sub Serve()
         Try
             Do
                 Dim context As HttpListenerContext = listener.GetContext()
-                Dim path As String = context.Request.Url.AbsolutePath.TrimStart("/"c)
                 SyncLock Asked
-                    Asked.Add(path)
+                    Asked.Add(context.Request.Url.AbsolutePath.TrimStart("/"c))
                 End SyncLock
-                Dim body As Byte() = Nothing
-                If Files.TryGetValue(path, body) Then
-                    context.Response.ContentLength64 = body.Length
-                    context.Response.OutputStream.Write(body, 0, body.Length)
-                Else
-                    context.Response.StatusCode = 404
-                End If
-                context.Response.Close()
+                ThreadPool.QueueUserWorkItem(AddressOf Answer, context)
             Loop
         Catch ex As HttpListenerException
         Catch ex As ObjectDisposedException
+        End Try
+    End Sub
+
+    Private Sub Answer(ByVal state As Object)
+        Dim context As HttpListenerContext = CType(state, HttpListenerContext)
+        Dim body As Byte() = Nothing
+        Try
+            If Files.TryGetValue(context.Request.Url.AbsolutePath.TrimStart("/"c), body) Then
+                context.Response.ContentLength64 = body.Length
+                context.Response.OutputStream.Write(body, 0, body.Length)
+            Else
+                context.Response.StatusCode = 404
+            End If
+            context.Response.Close()
+        Catch ex As Exception
         End Try
     End Sub
 

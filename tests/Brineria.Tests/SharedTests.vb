@@ -17,4 +17,18 @@ Public Class SharedTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ImagesAndIconsThatTheWindowsReadExist()
+        For Each image As Bitmap In {Global.Brineria.My.Resources._error, Global.Brineria.My.Resources.Link, Global.Brineria.My.Resources.Ready, Global.Brineria.My.Resources.dl_Largepng}
+            Assert.NotNull(image)
+        Next
+        UI.Run(Sub()
+                   Using updater As New Brineria.AutoUpdate, reader As New Brineria.txtform
+                       Assert.NotNull(updater.BackgroundImage)
+                       Assert.NotNull(updater.Icon)
+                       Assert.NotNull(reader.Icon)
+                   End Using
+               End Sub)
+    End Sub
+
 End Class

@@ -67,7 +67,11 @@ Public Class UpdaterTests
 
     ''' <summary>Clicks the middle of the window named text, as a user would.</summary>
     Private Shared Sub Press(ByVal text As String)
-        Dim m As Match = Regex.Match(Screen(), """" & text & """: \(\)\s+(\d+)x(\d+)\S*\s+\+(\d+)\+(\d+)")
+        Dim m As Match = Nothing
+        Assert.True(Within(10, Function()
+                                   m = Regex.Match(Screen(), """" & text & """: \(\)\s+(\d+)x(\d+)\S*\s+\+(\d+)\+(\d+)")
+                                   Return m.Success
+                               End Function), "no " & text)
         Dim x As Integer = CInt(m.Groups(3).Value) + CInt(m.Groups(1).Value) \ 2
         Dim y As Integer = CInt(m.Groups(4).Value) + CInt(m.Groups(2).Value) \ 2
         Process.Start("xdotool", "mousemove " & x & " " & y & " click 1").WaitForExit()
