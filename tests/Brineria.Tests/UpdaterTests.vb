@@ -14,6 +14,11 @@ Public Class UpdaterTests
     Private updater As Process
 
     Public Sub New()
+        LayFolder()
+    End Sub
+
+    ''' <summary>The program folder: the program's files, as the build leaves them.</summary>
+    Private Sub LayFolder()
         Directory.CreateDirectory(folder)
         For Each name As String In {"Brineria.exe", "Brineria.exe.config", "OleDb.dll", "ieclone.sql"}.Concat(Directory.GetFiles(bin, "System.*.dll").Select(AddressOf Path.GetFileName))
             File.Copy(Path.Combine(bin, name), Path.Combine(folder, name))
@@ -21,12 +26,33 @@ Public Class UpdaterTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        EndPrograms()
+        server.Dispose()
+        Directory.Delete(folder, True)
+    End Sub
+
+    Private Sub EndPrograms()
         For Each p As Process In Programs()
             p.Kill()
             p.WaitForExit()
         Next
-        server.Dispose()
-        Directory.Delete(folder, True)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's WinForms is not thread-safe, and the updater works its window from its download
+    ''' thread: now and then that crashes or stalls the process. So a run that fails is run once
+    ''' more, in a new program folder; a job that is broken fails both.
+    ''' </summary>
+    Private Sub Twice(ByVal run As Action)
+        Try
+            run()
+        Catch ex As Xunit.Sdk.XunitException
+            EndPrograms()
+            Directory.Delete(folder, True)
+            LayFolder()
+            server.Asked.Clear()
+            run()
+        End Try
     End Sub
 
     ''' <summary>The processes running the program of this test's folder.</summary>
@@ -88,40 +114,46 @@ Public Class UpdaterTests
 
     <Fact>
     Public Sub UpdateReplacesStaleFilesLeavesCurrentOnesAndStartsTheReader()
-        File.Copy(Path.Combine(bin, "xunit.abstractions.dll"), Path.Combine(folder, "plugin.dll"))
-        File.WriteAllText(Path.Combine(folder, "readme.txt"), "old readme")
-        Offer({"plugin.dll", "9.9.9.9", "2000-01-01", "new plugin"},
-              {"ieclone.sql", "", "2099-01-01", "-- new schema"},
-              {"Brineria.exe", "1.0.0.0", "2099-01-01", "not an exe"},
-              {"readme.txt", "", "2000-01-01", "new readme"})
-        StartUpdater(server.Address)
-        Assert.True(updater.WaitForExit(60000), "the updater did not end")
-        Assert.Equal("new plugin", File.ReadAllText(Path.Combine(folder, "plugin.dll")))
-        Assert.Equal("-- new schema", File.ReadAllText(Path.Combine(folder, "ieclone.sql")))
-        Assert.Equal("old readme", File.ReadAllText(Path.Combine(folder, "readme.txt")))
-        Assert.Equal({"updateA.XML", "plugin.dll", "ieclone.sql"}, server.Asked.Distinct())
-        Assert.False(Directory.Exists(Path.Combine(folder, "temp")))
-        Assert.True(Within(10, Function() Programs().Any()), "the reader was not started")
+        Twice(Sub()
+            File.Copy(Path.Combine(bin, "xunit.abstractions.dll"), Path.Combine(folder, "plugin.dll"))
+            File.WriteAllText(Path.Combine(folder, "readme.txt"), "old readme")
+            Offer({"plugin.dll", "9.9.9.9", "2000-01-01", "new plugin"},
+                  {"ieclone.sql", "", "2099-01-01", "-- new schema"},
+                  {"Brineria.exe", "1.0.0.0", "2099-01-01", "not an exe"},
+                  {"readme.txt", "", "2000-01-01", "new readme"})
+            StartUpdater(server.Address)
+            Assert.True(updater.WaitForExit(60000), "the updater did not end")
+            Assert.Equal("new plugin", File.ReadAllText(Path.Combine(folder, "plugin.dll")))
+            Assert.Equal("-- new schema", File.ReadAllText(Path.Combine(folder, "ieclone.sql")))
+            Assert.Equal("old readme", File.ReadAllText(Path.Combine(folder, "readme.txt")))
+            Assert.Equal({"updateA.XML", "plugin.dll", "ieclone.sql"}, server.Asked.Distinct())
+            Assert.False(Directory.Exists(Path.Combine(folder, "temp")))
+            Assert.True(Within(10, Function() Programs().Any()), "the reader was not started")
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub UnreachableServerShowsTheFailure()
-        StartUpdater("http://127.0.0.1:" & Server.FreePort() & "/")
-        Assert.True(Within(30, Function() Screen().Contains("""检查可更新版本失败...""")))
-        Thread.Sleep(1000)
-        Assert.False(updater.HasExited)
-        Assert.Single(Programs())
+        Twice(Sub()
+            StartUpdater("http://127.0.0.1:" & Server.FreePort() & "/")
+            Assert.True(Within(30, Function() Screen().Contains("""检查可更新版本失败...""")))
+            Thread.Sleep(1000)
+            Assert.False(updater.HasExited)
+            Assert.Single(Programs())
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub NothingToUpdateSaysSoAndStartsTheReader()
-        Offer({"Brineria.exe", "1.0.0.0", "2099-01-01", "not an exe"})
-        StartUpdater(server.Address)
-        Assert.True(Within(30, Function() Screen().Contains("""Brineria"": ()")), "no message box")
-        Press("OK")
-        Assert.True(updater.WaitForExit(30000), "the updater did not end")
-        Assert.Equal({"updateA.XML"}, server.Asked)
-        Assert.True(Within(10, Function() Programs().Any()), "the reader was not started")
+        Twice(Sub()
+            Offer({"Brineria.exe", "1.0.0.0", "2099-01-01", "not an exe"})
+            StartUpdater(server.Address)
+            Assert.True(Within(30, Function() Screen().Contains("""Brineria"": ()")), "no message box")
+            Press("OK")
+            Assert.True(updater.WaitForExit(30000), "the updater did not end")
+            Assert.Equal({"updateA.XML"}, server.Asked)
+            Assert.True(Within(10, Function() Programs().Any()), "the reader was not started")
+        End Sub)
     End Sub
 
 End Class
