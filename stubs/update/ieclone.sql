@@ -1,3 +1,4 @@
+-- Sample update content (stubs/update): a newer ieclone.sql, which adds a 夜间 style.
 -- The ieclone database: readstyle holds the reader's styles (color and font are ARGB numbers as
 -- text). Run by the OLE DB stand-in (stubs/OleDb) to create ieclone.mdb when it is missing.
 CREATE TABLE readstyle (
