@@ -86,7 +86,7 @@ Public Class frmDownload
                 'Get file ext
 
                 Dim fileExt As String
-                Dim fileName As String
+                Dim fileName As String = SaveasFilename
                 If Not InStr(SaveasFilename, ".") = 0 Then
                     config = Split(SaveasFilename, ".")
                     ' Only the text after the last dot counts as the extension: "a.b.zip" gives

@@ -58,15 +58,17 @@ Public Class DownloadTests
 
     <Fact>
     Public Sub DownloadIsSavedOnTheDesktopAndARepeatGetsANumber()
-        Dim url As String = Serve(name & ".zip", 3145728)
-        For Each saved As String In {name & ".zip", name & "(1).zip"}
-            WithDialog(url, Sub(f)
-                                f.btnOK.PerformClick()
-                                Assert.Equal("下载完成，文件已经保存到桌面,文件名" & saved, f.Label2.Text)
-                                Assert.Equal(server.Files(name & ".zip"), File.ReadAllBytes(Path.Combine(desktop, saved)))
-                                UI.Pump(3500)
-                                Assert.True(f.IsDisposed, "the dialog did not close itself")
-                            End Sub)
+        For Each served As String In {name & ".zip", name}
+            Dim url As String = Serve(served, 3145728)
+            For Each saved As String In {served, served.Replace(".zip", "") & "(1)" & Path.GetExtension(served)}
+                WithDialog(url, Sub(f)
+                                    f.btnOK.PerformClick()
+                                    Assert.Equal("下载完成，文件已经保存到桌面,文件名" & saved, f.Label2.Text)
+                                    Assert.Equal(server.Files(served), File.ReadAllBytes(Path.Combine(desktop, saved)))
+                                    UI.Pump(3500)
+                                    Assert.True(f.IsDisposed, "the dialog did not close itself")
+                                End Sub)
+            Next
         Next
     End Sub
 
