@@ -182,9 +182,9 @@ Public Class txtform
     Private Sub 新增风格ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新增风格ToolStripMenuItem.Click
         Panel1.Visible = True
         showstylelist()
-        ' Selecting index 0 applies the first listed style through changestyle. This needs at
-        ' least one style in the list.
-        selectstyle.SelectedIndex = 0
+        ' Selecting index 0 applies the first listed style through changestyle. With no style in
+        ' the list there is none to apply, and the panel opens to add the first one.
+        If selectstyle.Items.Count > 0 Then selectstyle.SelectedIndex = 0
         Button2.Enabled = False
         Button2.Visible = False
         Button5.Visible = False
@@ -227,6 +227,8 @@ Public Class txtform
     ''' shown, and sid keeps the row id for them.
     ''' </summary>
     Private Sub stylelist_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stylelist.SelectedIndexChanged
+        ' showstylelist clears the list, which can raise this with nothing selected.
+        If stylelist.SelectedIndex < 0 Then Exit Sub
         Button1.Enabled = False
         Button1.Visible = False
         Button2.Visible = True
@@ -284,7 +286,7 @@ Public Class txtform
             Dim t As New DataTable
             adp.Fill(t)
             wj.BackColor = Color.FromArgb(t.Rows(0).Item("color"))
-            wj.Font = New System.Drawing.Font("楷体GB2312", t.Rows(0).Item("size"))
+            wj.Font = New System.Drawing.Font("楷体_GB2312", t.Rows(0).Item("size"))
             wj.ForeColor = Color.FromArgb(t.Rows(0).Item("font"))
             Me.Text = "TXT阅读器-当前风格:" & t.Rows(0).Item("title")
             t.Dispose()
@@ -387,7 +389,7 @@ Public Class txtform
     End Sub
 
     Private Sub selectstyle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles selectstyle.SelectedIndexChanged
-        changestyle(selectstyle.SelectedItem)
+        If selectstyle.SelectedIndex >= 0 Then changestyle(selectstyle.SelectedItem)
     End Sub
 
     Private Sub getfirststyle()
@@ -432,7 +434,7 @@ Public Class txtform
             If t.Rows.Count > 0 Then
                 wj.BackColor = Color.FromArgb(t.Rows(0).Item("color"))
                 wj.ForeColor = Color.FromArgb(t.Rows(0).Item("font"))
-                wj.Font = New System.Drawing.Font("楷体GB2312", t.Rows(0).Item("size"))
+                wj.Font = New System.Drawing.Font("楷体_GB2312", t.Rows(0).Item("size"))
                 Me.Text = "TXT阅读器-当前风格:" & t.Rows(0).Item("title")
                 ' Setting SelectedItem raises selectstyle_SelectedIndexChanged. That makes
                 ' changestyle load the same row again.
@@ -508,7 +510,7 @@ Public Class txtform
 
         count = comm.ExecuteScalar()
         ' A style is only deleted if more than one row exists, so the table always keeps at least
-        ' one style. 新增风格 relies on this when it selects index 0.
+        ' one style.
         If count > 1 Then
             Dim command As OleDbCommand
 

@@ -154,6 +154,17 @@ Public Class ReaderTests
     End Sub
 
     <Fact>
+    Public Sub TheFirstStyleIsAddedToAnEmptyTable()
+        Sql("delete from readstyle")
+        WithReader(Sub(f)
+                       Assert.Empty(UI.Dialogs(AddressOf f.新增风格ToolStripMenuItem.PerformClick))
+                       Fill(f, "白纸", False)
+                       Assert.Empty(UI.Dialogs(AddressOf f.Button1.PerformClick))
+                       Assert.Equal({"白纸"}, f.stylelist.Items.Cast(Of String)())
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddingNeedsEveryFieldAndANewTitle()
         WithReader(Sub(f)
                        f.新增风格ToolStripMenuItem.PerformClick()
@@ -179,6 +190,9 @@ Public Class ReaderTests
                        f.新增风格ToolStripMenuItem.PerformClick()
                        f.stylelist.SelectedItem = "夜间"
                        Assert.Equal({"2", "-16777216", "12", "-1", "False"}, {f.sid.Text, f.sbgcolor.Text, f.sfontsize.Text, f.sfontcolor.Text, f.moren.Checked.ToString()})
+                       ' On Windows, showstylelist's Clear raises the lists' change with nothing selected.
+                       Assert.Empty(UI.Dialogs(Sub() f.stylelist.SelectedIndex = -1))
+                       Assert.Empty(UI.Dialogs(Sub() f.selectstyle.SelectedIndex = -1))
                        f.sname.Text = "深夜"
                        f.sfontsize.Text = "20"
                        f.moren.Checked = True
