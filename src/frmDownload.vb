@@ -9,18 +9,24 @@ Public Class frmDownload
     Private Sub frmDownload_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblInfo.Text = "下载地址: " & DLURL
         Dim hwq As System.Net.HttpWebRequest = Nothing
-        ' Create a new request to the mentioned URL.    
-        hwq = DirectCast(WebRequest.Create(DLURL), HttpWebRequest)
-        ' FILE SIZE
-        Dim filesize As Integer = CInt(hwq.GetResponse.ContentLength)
-        If filesize > 1048576 Then
-            ' 1048576 bytes is 1 MB: 3145728 bytes shows "3M/3M", and 1536 bytes shows "1K/1K".
-            Label3.Text = "文件大小:" & Math.Round(filesize / 1048576, 2) & "M/" & Math.Round(filesize / 1048576, 2) & "M"
-        Else
-            Label3.Text = "文件大小:" & (filesize \ 1024) & "K/" & (filesize \ 1024) & "K"
-        End If
-        ' Abort the Request. 
-        hwq.Abort()
+        Try
+            ' Create a new request to the mentioned URL.    
+            hwq = DirectCast(WebRequest.Create(DLURL), HttpWebRequest)
+            ' FILE SIZE
+            Dim filesize As Long = hwq.GetResponse.ContentLength
+            If filesize > 1048576 Then
+                ' 1048576 bytes is 1 MB: 3145728 bytes shows "3M/3M", and 1536 bytes shows "1K/1K".
+                Label3.Text = "文件大小:" & Math.Round(filesize / 1048576, 2) & "M/" & Math.Round(filesize / 1048576, 2) & "M"
+            Else
+                Label3.Text = "文件大小:" & (filesize \ 1024) & "K/" & (filesize \ 1024) & "K"
+            End If
+            ' Abort the Request. 
+            hwq.Abort()
+        Catch ex As Exception
+            Dim frmerr = New frmError
+            frmerr.err = ex
+            frmerr.ShowDialog()
+        End Try
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -40,7 +46,7 @@ Public Class frmDownload
         Dim offset As Integer
         Dim wreMyWebClient As New System.Net.WebClient()
         'Write the file content to FileStream
-        Dim fs As FileStream
+        Dim fs As FileStream = Nothing
         Dim config As System.Array
         Dim SaveasFilename As String
         Dim cur As Integer = 0
@@ -76,7 +82,9 @@ Public Class frmDownload
                 nowsize = iByteSize
             Loop
             If InStr(DLURL, "/") > 0 Then
-                config = Split(DLURL, "/")
+                ' The name is the last part of the url's path, without its query; for a path that
+                ' ends in "/" it is the part before that, and for no path the host.
+                config = Split(New Uri(DLURL).GetComponents(UriComponents.Host Or UriComponents.Path, UriFormat.UriEscaped).TrimEnd("/"c), "/")
                 SaveasFilename = config(UBound(config))
             Else
                 Label2.Text = "下载文件出错"
@@ -92,7 +100,7 @@ Public Class frmDownload
                     ' Only the text after the last dot counts as the extension: "a.b.zip" gives
                     ' ".zip" and the name "a.b".
                     fileExt = "." & config(UBound(config))
-                    fileName = Replace(SaveasFilename, fileExt, "")
+                    fileName = SaveasFilename.Substring(0, SaveasFilename.Length - fileExt.Length)
                 End If
                 'Exist File
                 For i As Integer = 1 To 1000
@@ -119,6 +127,9 @@ Public Class frmDownload
             myWebRequest.Abort()
             s.Close()
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
+            If s IsNot Nothing Then s.Close()
+            If myWebRequest IsNot Nothing Then myWebRequest.Abort()
             Dim frmerr = New frmError
             frmerr.err = ex
             frmerr.ShowDialog()

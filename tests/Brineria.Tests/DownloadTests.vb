@@ -58,16 +58,20 @@ Public Class DownloadTests
 
     <Fact>
     Public Sub DownloadIsSavedOnTheDesktopAndARepeatGetsANumber()
-        For Each served As String In {name & ".zip", name}
+        ' A url that ends in "/" is named by its last part; the repeat asks with a query, which is
+        ' no part of the name.
+        For Each served As String In {name & ".zip", name & "/"}
             Dim url As String = Serve(served, 3145728)
-            For Each saved As String In {served, served.Replace(".zip", "") & "(1)" & Path.GetExtension(served)}
-                WithDialog(url, Sub(f)
-                                    f.btnOK.PerformClick()
-                                    Assert.Equal("下载完成，文件已经保存到桌面,文件名" & saved, f.Label2.Text)
-                                    Assert.Equal(server.Files(served), File.ReadAllBytes(Path.Combine(desktop, saved)))
-                                    UI.Pump(3500)
-                                    Assert.True(f.IsDisposed, "the dialog did not close itself")
-                                End Sub)
+            Dim saved As String = served.TrimEnd("/"c)
+            For Each query As String In {"", "?v=2"}
+                WithDialog(url & query, Sub(f)
+                                            f.btnOK.PerformClick()
+                                            Assert.Equal("下载完成，文件已经保存到桌面,文件名" & saved, f.Label2.Text)
+                                            Assert.Equal(server.Files(served), File.ReadAllBytes(Path.Combine(desktop, saved)))
+                                            UI.Pump(3500)
+                                            Assert.True(f.IsDisposed, "the dialog did not close itself")
+                                        End Sub)
+                saved = name & "(1)" & Path.GetExtension(served)
             Next
         Next
     End Sub
@@ -81,6 +85,12 @@ Public Class DownloadTests
                             server.Dispose()
                             Assert.StartsWith("frmError: ", UI.Dialogs(AddressOf f.btnOK.PerformClick).Single())
                         End Sub)
+        UI.Run(Sub()
+                   Dim f As New frmDownload With {.DLURL = url}
+                   Assert.StartsWith("frmError: ", UI.Dialogs(AddressOf f.Show).Single())
+                   Assert.Equal("下载地址: " & url, f.lblInfo.Text)
+                   f.Close()
+               End Sub)
         Assert.Empty(Directory.GetFiles(desktop, name & "*"))
     End Sub
 
