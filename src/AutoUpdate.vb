@@ -199,7 +199,7 @@ Public Class AutoUpdate
             Exit Sub
         End If
         Try
-            For i As Integer = 0 To UPdateDataSet.Tables("file").Rows.Count
+            For i As Integer = 0 To UPdateDataSet.Tables("file").Rows.Count - 1
                 Alldownloadbyte += UPdateDataSet.Tables("file").Rows(i).Item("filelength")
             Next
         Catch ex As Exception
@@ -325,11 +325,12 @@ Public Class AutoUpdate
 
         If t.ThreadState = System.Threading.ThreadState.Running Or _
              t.ThreadState = System.Threading.ThreadState.WaitSleepJoin Then e.Cancel = True
-        Dispose()
+        If Not e.Cancel Then Dispose()
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         If Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName).Length > 1 Then
             Me.Dispose()
+            Exit Sub
         End If
         Control.CheckForIllegalCrossThreadCalls = False
         t = New Thread(AddressOf Downfiles)
