@@ -65,8 +65,6 @@ Public Class txtform
             ' Me.Text is set only after LoadFile succeeds. Any failure, including having no file
             ' chosen, goes to the empty Catch and leaves both the text and the title as they were.
             wj.LoadFile(s, RichTextBoxStreamType.PlainText)
-            Dim a As String
-            a = Me.Text
             Me.Text = System.IO.Path.GetFileName(s)
         Catch ex As Exception
 
@@ -75,7 +73,7 @@ Public Class txtform
     Private Sub wj_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles wj.LinkClicked
         System.Diagnostics.Process.Start(e.LinkText)
     End Sub
-    Private Sub TXT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub txtform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The style lists must be filled before getfirststyle runs. It selects the starting style
         ' by title in selectstyle, and that only works if the title is already an item.
         showstylelist()
@@ -91,7 +89,7 @@ Public Class txtform
         wj.BackColor = ColorDialog1.Color
     End Sub
 
-    Private Sub sfontsize_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles sfontcolor.MouseClick
+    Private Sub sfontcolor_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles sfontcolor.MouseClick
         ColorDialog1.ShowDialog()
         sfontcolor.Text = ColorDialog1.Color.ToArgb().ToString
         wj.ForeColor = ColorDialog1.Color
@@ -395,13 +393,13 @@ Public Class txtform
     Private Sub getfirststyle()
         Dim sql As String
         Dim have As Boolean
-        Dim firsttitle As String
+        Dim firstquery As String
         sql = "select id from readstyle where default=true"
         Dim conn As OleDbConnection = New OleDbConnection(AppManager.ConnString)
         Dim command As OleDbCommand
         command = New OleDbCommand(sql, conn)
         have = True
-        firsttitle = ""
+        firstquery = ""
         conn.Open()
         Dim scount As Integer
         scount = command.ExecuteScalar()
@@ -409,7 +407,7 @@ Public Class txtform
         ' row by id is used. If several are marked default, the one with the highest id wins.
         If scount > 0 Then
             have = True
-            firsttitle = "select top 1 * from readstyle where default=true order by id desc"
+            firstquery = "select top 1 * from readstyle where default=true order by id desc"
         Else
             have = False
         End If
@@ -418,17 +416,16 @@ Public Class txtform
             command = New OleDbCommand("select count(*) from readstyle", conn)
             scount = CInt(command.ExecuteScalar())
             If scount > 0 Then
-                firsttitle = "select top 1 * from readstyle order by id desc"
+                firstquery = "select top 1 * from readstyle order by id desc"
             End If
         End If
 
-        ' firsttitle is a SQL query here, not a title. An empty string means the table has no
-        ' rows, and the reader keeps its designer look.
-        If firsttitle <> "" Then
+        ' An empty firstquery means the table has no rows, and the reader keeps its designer look.
+        If firstquery <> "" Then
             command.Dispose()
 
             Dim adp As OleDbDataAdapter
-            adp = New OleDbDataAdapter(firsttitle, conn)
+            adp = New OleDbDataAdapter(firstquery, conn)
             Dim t As New DataTable
             adp.Fill(t)
             If t.Rows.Count > 0 Then
