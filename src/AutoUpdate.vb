@@ -87,7 +87,7 @@ Public Class AutoUpdate
         Else
             Label2.Text = "当前版本：" & Getcurversion(Application.StartupPath & "\" & Me.UPdateDataSet.Tables("file").Rows(0).Item("target"))
             Label3.Text = "服务器版本：" & Me.UPdateDataSet.Tables("file").Rows(0).Item("version")
-            ChkAlldownloadbtye()
+            ChkAlldownloadbyte()
         End If
     End Sub
 
@@ -113,7 +113,7 @@ Public Class AutoUpdate
         LblStatus.Text = "正在下载更新文件..."
 
         Dim ReadBytes As Long
-        Dim Fil1 As FileStream
+        Dim TempFile As FileStream
         Dim i As Integer
         Dim BytesRead As Integer
         Dim buffer() As Byte
@@ -121,7 +121,7 @@ Public Class AutoUpdate
         Dim stmRequest As HttpWebRequest = Nothing
         Dim DataStream As Stream = Nothing
         Dim CntRead As Integer
-        Dim D As WebClient = New WebClient
+        Dim FileWebClient As WebClient = New WebClient
         Progressdownload.Minimum = 0
         Progressdownload.Maximum = Alldownloadbyte
         Progressdownload.Value = 0
@@ -140,7 +140,7 @@ Public Class AutoUpdate
                 ReDim buffer(UPdateDataSet.Tables("file").Rows(i).Item("filelength") - 1)
                 stmRequest = CType(WebRequest.Create(UPdateDataSet.Tables("file").Rows(i).Item("downurl")), HttpWebRequest)
                 stmResponse = CType(stmRequest.GetResponse, HttpWebResponse)
-                DataStream = D.OpenRead(UPdateDataSet.Tables("file").Rows(i).Item("downurl"))
+                DataStream = FileWebClient.OpenRead(UPdateDataSet.Tables("file").Rows(i).Item("downurl"))
                 ReadBytes = buffer.Length
                 ProgressCdownload.Maximum = ReadBytes
                 ProgressCdownload.Value = 0
@@ -162,10 +162,10 @@ Public Class AutoUpdate
                     End If
                 Loop
 
-                Fil1 = New FileStream(PathInsideFolder(Tempfolder, Convert.ToString(UPdateDataSet.Tables("file").Rows(i).Item("filename"))), FileMode.Create)
-                Fil1.Write(buffer, 0, buffer.Length)
-                Fil1.Flush()
-                Fil1.Close()
+                TempFile = New FileStream(PathInsideFolder(Tempfolder, Convert.ToString(UPdateDataSet.Tables("file").Rows(i).Item("filename"))), FileMode.Create)
+                TempFile.Write(buffer, 0, buffer.Length)
+                TempFile.Flush()
+                TempFile.Close()
                 stmRequest.Abort()
                 DataStream.Close()
             Next
@@ -191,7 +191,7 @@ Public Class AutoUpdate
 
     End Sub
 
-    Private Sub ChkAlldownloadbtye()
+    Private Sub ChkAlldownloadbyte()
         'check all the bytes to show the total-progressbar-evrey-time the file has been provided
         If Me.UPdateDataSet.Tables.Count = 0 Then
             PictureBox1.Image = My.Resources._error
@@ -244,8 +244,7 @@ Public Class AutoUpdate
 
     Private Function Getcurversion(ByVal filepath As String) As String
         Try
-            Dim version As String = System.Diagnostics.FileVersionInfo.GetVersionInfo(filepath).FileVersion.ToString
-            Return version
+            Return System.Diagnostics.FileVersionInfo.GetVersionInfo(filepath).FileVersion
         Catch ex As Exception
             Return Nothing
         End Try
@@ -280,7 +279,7 @@ Public Class AutoUpdate
 
     Private Sub DelTmpFiles()
         Try
-            DeleteDir(Me.dirChild(Tempfolder))
+            DeleteFiles(Me.dirChild(Tempfolder))
             Directory.Delete(Tempfolder)
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -290,11 +289,11 @@ Public Class AutoUpdate
     End Sub
 
 
-    Private Sub DeleteDir(ByVal strDir() As String)
+    Private Sub DeleteFiles(ByVal strFiles() As String)
 
-        For intFlag As Short = 0 To CType(UBound(strDir), Short)
+        For intFlag As Short = 0 To CType(UBound(strFiles), Short)
 
-            File.Delete(strDir(intFlag))
+            File.Delete(strFiles(intFlag))
         Next intFlag
     End Sub
 
@@ -319,7 +318,7 @@ Public Class AutoUpdate
     End Sub
 
 
-    Private Sub frmMain_Closing(ByVal sender As System.Object, _
+    Private Sub AutoUpdate_Closing(ByVal sender As System.Object, _
                               ByVal e As  _
                                System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
@@ -327,7 +326,7 @@ Public Class AutoUpdate
              t.ThreadState = System.Threading.ThreadState.WaitSleepJoin Then e.Cancel = True
         If Not e.Cancel Then Dispose()
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub AutoUpdate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         If Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName).Length > 1 Then
             Me.Dispose()
             Exit Sub
