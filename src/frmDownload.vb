@@ -47,9 +47,8 @@ Public Class frmDownload
         Dim wreMyWebClient As New System.Net.WebClient()
         'Write the file content to FileStream
         Dim fs As FileStream = Nothing
-        Dim config As System.Array
+        Dim parts As System.Array
         Dim SaveasFilename As String
-        Dim cur As Integer = 0
         Try
             offset = 0
             myWebRequest = DirectCast(WebRequest.Create(DLURL), HttpWebRequest)
@@ -64,10 +63,10 @@ Public Class frmDownload
             ' then stays empty for the whole download.
             iStreamSize = Math.Max(0L, response.ContentLength)
             'Read the bytes from the stream and store them as they arrive
-            allsize = CInt(Math.Min(iStreamSize, CLng(Integer.MaxValue)))
+            allsize = CInt(Math.Min(iStreamSize, Integer.MaxValue))
             Progressdownload.Minimum = 0
             ' ProgressBar.Maximum is an Integer, so lengths above Integer.MaxValue are capped.
-            Progressdownload.Maximum = CInt(Math.Min(iStreamSize, CLng(Integer.MaxValue)))
+            Progressdownload.Maximum = CInt(Math.Min(iStreamSize, Integer.MaxValue))
             Progressdownload.Value = 0
             Do
                 iByteSize = s.Read(bytStream, 0, bytStream.Length)
@@ -84,8 +83,8 @@ Public Class frmDownload
             If InStr(DLURL, "/") > 0 Then
                 ' The name is the last part of the url's path, without its query; for a path that
                 ' ends in "/" it is the part before that, and for no path the host.
-                config = Split(New Uri(DLURL).GetComponents(UriComponents.Host Or UriComponents.Path, UriFormat.UriEscaped).TrimEnd("/"c), "/")
-                SaveasFilename = config(UBound(config))
+                parts = Split(New Uri(DLURL).GetComponents(UriComponents.Host Or UriComponents.Path, UriFormat.UriEscaped).TrimEnd("/"c), "/")
+                SaveasFilename = parts(UBound(parts))
             Else
                 Label2.Text = "下载文件出错"
             End If
@@ -96,10 +95,10 @@ Public Class frmDownload
                 Dim fileExt As String
                 Dim fileName As String = SaveasFilename
                 If Not InStr(SaveasFilename, ".") = 0 Then
-                    config = Split(SaveasFilename, ".")
+                    parts = Split(SaveasFilename, ".")
                     ' Only the text after the last dot counts as the extension: "a.b.zip" gives
                     ' ".zip" and the name "a.b".
-                    fileExt = "." & config(UBound(config))
+                    fileExt = "." & parts(UBound(parts))
                     fileName = SaveasFilename.Substring(0, SaveasFilename.Length - fileExt.Length)
                 End If
                 'Exist File
