@@ -41,7 +41,7 @@ Public Class UpdaterTests
     ''' <summary>
     ''' Mono's WinForms is not thread-safe, and the updater works its window from its download
     ''' thread: now and then that crashes or stalls the process. So a run that fails is run once
-    ''' more, in a new program folder; a job that is broken fails both.
+    ''' more, in a new program folder; a real fault fails both.
     ''' </summary>
     Private Sub Twice(ByVal run As Action)
         Try
